@@ -49,6 +49,7 @@ Public Class Main
         ' Daten tab remains. In the reverse order, the Update tab would remain instead.
         Tab1.TabPages.RemoveAt(1)
         Tab1.TabPages.RemoveAt(0)
+        Daten_Tab.Show()
 
         FileIO.Settings_laden()
         Tag_edit.Value = Now.Day
