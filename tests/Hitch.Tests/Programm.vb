@@ -16,7 +16,8 @@ Public Class Programm
         Faden = New Threading.Thread(Sub() GetType(Main).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
         Faden.SetApartmentState(Threading.ApartmentState.STA)
         Faden.Start()
-        Assert.True(Warten(Function() Application.OpenForms.OfType(Of Main)().Any(Function(f) f.IsHandleCreated)))
+        ' Mono runs an Invoke on the calling thread until the handle's thread is known.
+        Assert.True(Warten(Function() Application.OpenForms.OfType(Of Main)().Any(Function(f) f.IsHandleCreated AndAlso f.InvokeRequired)))
         Form = Application.OpenForms.OfType(Of Main)().First()
     End Sub
 
