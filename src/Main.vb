@@ -204,11 +204,12 @@ Public Class Main
 
             If drive.DriveType = IO.DriveType.Removable Then
 
-                ' Drive A and removable drives without a volume label are skipped. Only a drive
-                ' labelled HitchSignal receives the file.
+                ' Drive A, removable drives that are not ready (an empty card reader slot) and
+                ' those without a volume label are skipped. Only a drive labelled HitchSignal
+                ' receives the file.
                 If drive.Name = "A:\" Then
                 Else
-                    If drive.VolumeLabel = "" Then
+                    If (Not drive.IsReady) OrElse drive.VolumeLabel = "" Then
                     Else
 
 
@@ -225,10 +226,9 @@ Public Class Main
                             IO.File.Delete(Drive_Name & "firmware.bin")
 
                             ListBox1.Items.Add("Flash wird neu geschrieben...")
-                            ' The file is copied under Dateiname, not as firmware.bin. File.Copy
-                            ' does not overwrite, so an existing file of that name on the drive
-                            ' ends the copy with an exception.
-                            IO.File.Copy(Dateipfad, Drive_Name & Dateiname)
+                            ' The file is copied under Dateiname, not as firmware.bin, and
+                            ' replaces a file of that name already on the drive.
+                            IO.File.Copy(Dateipfad, Drive_Name & Dateiname, True)
 
                             ListBox1.Items.Add("Flash erfolgreich geschrieben! Bitte Elektronik abziehen!")
 
